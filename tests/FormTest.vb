@@ -8,6 +8,7 @@ Public MustInherit Class FormTest
 
     Private ReadOnly OldDir As String = Environment.CurrentDirectory
     Protected ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private Line As Process
 
     Protected Sub New()
         Directory.CreateDirectory(Dir)
@@ -22,7 +23,21 @@ Public MustInherit Class FormTest
         CType(Find(f, name), Button).PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Links COM1 in the test's folder through socat to the device stand-in run with these
+    ''' arguments, as the README's start commands do.
+    ''' </summary>
+    Protected Sub StartLine(ByVal ParamArray args() As String)
+        Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Devices.exe")
+        Line = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=COM1 ""EXEC:mono " & exe & " " & String.Join(" ", args) & """") With {.UseShellExecute = False, .WorkingDirectory = Dir})
+        For i = 1 To 50
+            If File.Exists(Path.Combine(Dir, "COM1")) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        If Line IsNot Nothing Then Line.Kill()
         Environment.CurrentDirectory = OldDir
         Directory.Delete(Dir, True)
     End Sub
