@@ -2,10 +2,11 @@
 ''' Stand-in for the devices on the serial line (no hardware here). socat links a pseudo-terminal,
 ''' the program's COM port, to this program's standard input and output.
 ''' "relay ID... [ID]V0n=value...": relay/IO modules with the IDs given; a value not given is 0.
+''' "sensor reading...": a distance sensor that sends the readings given, round and round.
 ''' </summary>
 Module Devices
     Sub Main(ByVal args() As String)
-        Relay(args)
+        If args(0) = "sensor" Then Sensor(args) Else Relay(args)
     End Sub
 
     ''' <summary>
@@ -30,11 +31,11 @@ Module Devices
                 If m.Success AndAlso ids.Contains(m.Groups(1).Value) Then
                     If m.Groups(3).Success Then
                         outputs(m.Groups(1).Value & m.Groups(3).Value) = m.Groups(4).Value
-                        Answer(m.Value)
+                        Send(m.Value)
                     ElseIf values.ContainsKey(m.Value) Then
-                        Answer(m.Value & "=" & values(m.Value))
+                        Send(m.Value & "=" & values(m.Value))
                     Else
-                        Answer(m.Value & "=0")
+                        Send(m.Value & "=0")
                     End If
                 End If
                 command.Clear()
@@ -43,7 +44,19 @@ Module Devices
         Loop
     End Sub
 
-    Sub Answer(ByVal line As String)
+    ''' <summary>
+    ''' Sends one reading a line about every 500 ms, such as "D:000150 mm" for 150.
+    ''' </summary>
+    Sub Sensor(ByVal args() As String)
+        Dim i = 1
+        Do
+            Send("D:" & CInt(args(i)).ToString("000000") & " mm")
+            Threading.Thread.Sleep(500)
+            i = If(i = args.Length - 1, 1, i + 1)
+        Loop
+    End Sub
+
+    Sub Send(ByVal line As String)
         Console.Out.Write(line & vbCrLf)
         Console.Out.Flush()
     End Sub
