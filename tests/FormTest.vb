@@ -37,7 +37,8 @@ Public MustInherit Class FormTest
     End Sub
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
-        If Line IsNot Nothing Then Line.Kill()
+        ' SIGTERM, which socat hands on to the stand-in; Process.Kill would leave the stand-in running.
+        If Line IsNot Nothing Then Process.Start("kill", CStr(Line.Id)).WaitForExit()
         Environment.CurrentDirectory = OldDir
         Directory.Delete(Dir, True)
     End Sub
