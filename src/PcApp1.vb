@@ -27,8 +27,8 @@ Public Class PcApp1
     ''' labels per module.
     ''' </summary>
     Private Sub LoadSettings()
-        ' A missing or short file jumps to L1, which supplies defaults. Fields already read before
-        ' the failure keep their loaded values.
+        ' A missing or short file jumps to L1, which closes it and supplies defaults. Fields already
+        ' read before the failure keep their loaded values.
         On Error GoTo L1
         FileOpen(1, "AppMem", OpenMode.Input)
         Input(1, COM)
@@ -75,6 +75,7 @@ L0:
 L1:
         ' Numbers assigned to String fields become "1" and "9600". The module IDs go back to 0 to
         ' 3, matching the designer defaults.
+        FileClose(1)
         COM = 1
         BAUD = 9600
         ID = ""

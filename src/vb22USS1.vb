@@ -40,6 +40,7 @@ L0:
 
         Exit Sub
 L1:
+        FileClose(1)
         COM = 1
         BAUD = 9600
         MyNula = 0
@@ -53,7 +54,7 @@ L1:
     Private Sub MySaveSettings()
         COM = txtCom.Text
         BAUD = txtBaud.Text
-        MyNula = txtMyNula.Text
+        MyNula = Val(txtMyNula.Text)
         FileOpen(1, "AppMem", OpenMode.Output)
         Write(1, COM, BAUD, MyNula, txtSPass.Text, CheckBox1.CheckState)
         Write(1, txtLo.Text, txtHi.Text)

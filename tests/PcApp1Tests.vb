@@ -43,4 +43,16 @@ Public Class PcApp1Tests
             Assert.Equal("Try", Find(f, "txtSPass").Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ShortAppMemIsClosedSoSaveAllWrites()
+        File.WriteAllText("AppMem", """2"",""9600""" & vbCrLf)
+        Using f = Start()
+            Find(f, "txtCom").Text = "3"
+            Click(f, "cmdButSave")
+        End Using
+        Using f = Start()
+            Assert.Equal("3", Find(f, "txtCom").Text)
+        End Using
+    End Sub
 End Class

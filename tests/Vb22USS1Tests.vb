@@ -71,6 +71,26 @@ Public Class Vb22USS1Tests
     End Sub
 
     <Fact>
+    Public Sub MalformedAppMemIsClosedSoSaveAllWrites()
+        File.WriteAllText("AppMem", """1"",""9600"",""x""" & vbCrLf)
+        f.Show()
+        Find(f, "txtCom").Text = "4"
+        Click(f, "cmdButSave")
+        Assert.StartsWith("""4""", File.ReadAllText("AppMem"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveAllWithLettersInZeroSavesZero()
+        f.Show()
+        Find(f, "txtMyNula").Text = "abc"
+        Click(f, "cmdButSave")
+        Using g As New vb22USS1()
+            g.Show()
+            Assert.Equal("0", Find(g, "txtMyNula").Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MonitoringMarksLimitsSoundsTheAlarmAndStops()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "a1.wav"), "a1.wav")
         StartLine("sensor", "5", "100", "250")
