@@ -5,7 +5,7 @@ Public Class PcApp1
     ''' </summary>
     Dim COM, BAUD, ID, UPort As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PcApp1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This must run before the check below, because txtSPass is filled from the saved file.
         LoadSettings()
         ' This is an exact, case-sensitive match of the whole text.
@@ -480,15 +480,12 @@ L0:
         Port()
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this to cmdID3v1.
-    ''' </summary>
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3v1.Click
+    Private Sub cmdID3v1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3v1.Click
         UPort = txtID3.Text & "V01"
         Port()
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3v2.Click
+    Private Sub cmdID3v2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3v2.Click
         UPort = txtID3.Text & "V02"
         Port()
     End Sub
@@ -536,15 +533,12 @@ L0:
         Port()
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this to cmdID4v1.
-    ''' </summary>
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4v1.Click
+    Private Sub cmdID4v1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4v1.Click
         UPort = txtID4.Text & "V01"
         Port()
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4v2.Click
+    Private Sub cmdID4v2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4v2.Click
         UPort = txtID4.Text & "V02"
         Port()
     End Sub

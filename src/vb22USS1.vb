@@ -8,7 +8,7 @@ Public Class vb22USS1
     Dim ID As String
     Dim UPort As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub vb22USS1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call LoadSettings()
         If txtSPass.Text = "PASSWORD_PLACEHOLDER" Then
             Me.Text = "QuanoNo.com: " & Me.Name
