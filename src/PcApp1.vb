@@ -135,16 +135,16 @@ L1:
         SerialPort1.Open()
         ' A lone carriage return goes out ahead of every command, and then the command ends with
         ' its own carriage return.
-        SerialPort1.Write(Chr(13))
-        SerialPort1.Write(UPort & Chr(13))
+        SerialPort1.Write(vbCr)
+        SerialPort1.Write(UPort & vbCr)
         ' This is set before ReadLine, so a silent module ends the wait after 2000 ms with a
         ' timeout, which is handled at L0.
         SerialPort1.ReadTimeout = 2000
         XMes = SerialPort1.ReadLine
         ' This shows the raw reply, including the character trimmed off below.
         txtMsg.Text = XMes
-        Dim Left3Chr As String
-        Dim LenMsg, LenMsg3 As Integer
+        Dim Left5Chr As String
+        Dim LenMsg As Integer
         LenMsg = Len(XMes)
         ' ReadLine stops at the port's NewLine, and one more trailing character is cut here before
         ' matching. An empty reply gives a length of -1, which Strings.Left rejects with an
@@ -287,72 +287,72 @@ L1:
         Else
             ' Replies shorter than four characters match nothing, so only txtMsg shows them.
             If LenMsg > 4 Then
-                ' Left3Chr holds five characters here, the one-character ID plus "Vnn=". For
+                ' Left5Chr holds the one-character ID plus "Vnn=". For
                 ' "1V03=23.5" it gets "1V03=" and the label gets "23.5"; a reply of exactly five
                 ' characters leaves an empty string.
-                Left3Chr = Strings.Left(XMes, 5)
+                Left5Chr = Strings.Left(XMes, 5)
                 XMes = Strings.Right(XMes, LenMsg - 5)
-                If Left3Chr = txtID1.Text & "V01=" Then
+                If Left5Chr = txtID1.Text & "V01=" Then
                     LabelID1v1.Text = XMes
                 End If
-                If Left3Chr = txtID1.Text & "V02=" Then
+                If Left5Chr = txtID1.Text & "V02=" Then
                     LabelID1v2.Text = XMes
                 End If
-                If Left3Chr = txtID1.Text & "V03=" Then
+                If Left5Chr = txtID1.Text & "V03=" Then
                     LabelID1v3.Text = XMes
                 End If
-                If Left3Chr = txtID1.Text & "V04=" Then
+                If Left5Chr = txtID1.Text & "V04=" Then
                     LabelID1v4.Text = XMes
                 End If
-                If Left3Chr = txtID1.Text & "V05=" Then
+                If Left5Chr = txtID1.Text & "V05=" Then
                     LabelID1v5.Text = XMes
                 End If
 
-                If Left3Chr = txtID2.Text & "V01=" Then
+                If Left5Chr = txtID2.Text & "V01=" Then
                     LabelID2v1.Text = XMes
                 End If
-                If Left3Chr = txtID2.Text & "V02=" Then
+                If Left5Chr = txtID2.Text & "V02=" Then
                     LabelID2v2.Text = XMes
                 End If
-                If Left3Chr = txtID2.Text & "V03=" Then
+                If Left5Chr = txtID2.Text & "V03=" Then
                     LabelID2v3.Text = XMes
                 End If
-                If Left3Chr = txtID2.Text & "V04=" Then
+                If Left5Chr = txtID2.Text & "V04=" Then
                     LabelID2v4.Text = XMes
                 End If
-                If Left3Chr = txtID2.Text & "V05=" Then
+                If Left5Chr = txtID2.Text & "V05=" Then
                     LabelID2v5.Text = XMes
                 End If
 
-                If Left3Chr = txtID3.Text & "V01=" Then
+                If Left5Chr = txtID3.Text & "V01=" Then
                     LabelID3v1.Text = XMes
                 End If
-                If Left3Chr = txtID3.Text & "V02=" Then
+                If Left5Chr = txtID3.Text & "V02=" Then
                     LabelID3v2.Text = XMes
                 End If
-                If Left3Chr = txtID3.Text & "V03=" Then
+                If Left5Chr = txtID3.Text & "V03=" Then
                     LabelID3v3.Text = XMes
                 End If
-                If Left3Chr = txtID3.Text & "V04=" Then
+                If Left5Chr = txtID3.Text & "V04=" Then
                     LabelID3v4.Text = XMes
                 End If
-                If Left3Chr = txtID3.Text & "V05=" Then
+                If Left5Chr = txtID3.Text & "V05=" Then
                     LabelID3v5.Text = XMes
                 End If
 
-                If Left3Chr = txtID4.Text & "V01=" Then
+                If Left5Chr = txtID4.Text & "V01=" Then
                     LabelID4v1.Text = XMes
                 End If
-                If Left3Chr = txtID4.Text & "V02=" Then
+                If Left5Chr = txtID4.Text & "V02=" Then
                     LabelID4v2.Text = XMes
                 End If
-                If Left3Chr = txtID4.Text & "V03=" Then
+                If Left5Chr = txtID4.Text & "V03=" Then
                     LabelID4v3.Text = XMes
                 End If
-                If Left3Chr = txtID4.Text & "V04=" Then
+                If Left5Chr = txtID4.Text & "V04=" Then
                     LabelID4v4.Text = XMes
                 End If
-                If Left3Chr = txtID4.Text & "V05=" Then
+                If Left5Chr = txtID4.Text & "V05=" Then
                     LabelID4v5.Text = XMes
                 End If
             End If
