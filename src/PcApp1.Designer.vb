@@ -97,14 +97,14 @@ Partial Class PcApp1
         Me.LabelID3v1 = New System.Windows.Forms.Label()
         Me.cmdID3v2 = New System.Windows.Forms.Button()
         Me.cmdID3v1 = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
-        Me.Button7 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.Button5 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmdID3out4OFF = New System.Windows.Forms.Button()
+        Me.cmdID3out4ON = New System.Windows.Forms.Button()
+        Me.cmdID3out3OFF = New System.Windows.Forms.Button()
+        Me.cmdID3out3ON = New System.Windows.Forms.Button()
+        Me.cmdID3out2OFF = New System.Windows.Forms.Button()
+        Me.cmdID3out2ON = New System.Windows.Forms.Button()
+        Me.cmdID3out1OFF = New System.Windows.Forms.Button()
+        Me.cmdID3out1ON = New System.Windows.Forms.Button()
         Me.txtID3 = New System.Windows.Forms.TextBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.cmdID4v5 = New System.Windows.Forms.Button()
@@ -122,14 +122,14 @@ Partial Class PcApp1
         Me.LabelID4v1 = New System.Windows.Forms.Label()
         Me.cmdID4v2 = New System.Windows.Forms.Button()
         Me.cmdID4v1 = New System.Windows.Forms.Button()
-        Me.Button18 = New System.Windows.Forms.Button()
-        Me.Button17 = New System.Windows.Forms.Button()
-        Me.Button16 = New System.Windows.Forms.Button()
-        Me.Button15 = New System.Windows.Forms.Button()
-        Me.Button14 = New System.Windows.Forms.Button()
-        Me.Button13 = New System.Windows.Forms.Button()
-        Me.Button12 = New System.Windows.Forms.Button()
-        Me.Button11 = New System.Windows.Forms.Button()
+        Me.cmdID4out4OFF = New System.Windows.Forms.Button()
+        Me.cmdID4out4ON = New System.Windows.Forms.Button()
+        Me.cmdID4out3OFF = New System.Windows.Forms.Button()
+        Me.cmdID4out3ON = New System.Windows.Forms.Button()
+        Me.cmdID4out2OFF = New System.Windows.Forms.Button()
+        Me.cmdID4out2ON = New System.Windows.Forms.Button()
+        Me.cmdID4out1OFF = New System.Windows.Forms.Button()
+        Me.cmdID4out1ON = New System.Windows.Forms.Button()
         Me.txtID4 = New System.Windows.Forms.TextBox()
         Me.TimerTry = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox1.SuspendLayout()
@@ -753,14 +753,14 @@ Partial Class PcApp1
         Me.GroupBox2.Controls.Add(Me.LabelID3v1)
         Me.GroupBox2.Controls.Add(Me.cmdID3v2)
         Me.GroupBox2.Controls.Add(Me.cmdID3v1)
-        Me.GroupBox2.Controls.Add(Me.Button8)
-        Me.GroupBox2.Controls.Add(Me.Button7)
-        Me.GroupBox2.Controls.Add(Me.Button6)
-        Me.GroupBox2.Controls.Add(Me.Button5)
-        Me.GroupBox2.Controls.Add(Me.Button4)
-        Me.GroupBox2.Controls.Add(Me.Button3)
-        Me.GroupBox2.Controls.Add(Me.Button2)
-        Me.GroupBox2.Controls.Add(Me.Button1)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out4OFF)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out4ON)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out3OFF)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out3ON)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out2OFF)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out2ON)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out1OFF)
+        Me.GroupBox2.Controls.Add(Me.cmdID3out1ON)
         Me.GroupBox2.Controls.Add(Me.txtID3)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 315)
         Me.GroupBox2.Name = "GroupBox2"
@@ -924,77 +924,77 @@ Partial Class PcApp1
         Me.cmdID3v1.Text = "V01?"
         Me.cmdID3v1.UseVisualStyleBackColor = True
         '
-        'Button8
+        'cmdID3out4OFF
         '
-        Me.Button8.Location = New System.Drawing.Point(249, 74)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(75, 23)
-        Me.Button8.TabIndex = 36
-        Me.Button8.Text = "Out4OFF"
-        Me.Button8.UseVisualStyleBackColor = True
+        Me.cmdID3out4OFF.Location = New System.Drawing.Point(249, 74)
+        Me.cmdID3out4OFF.Name = "cmdID3out4OFF"
+        Me.cmdID3out4OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out4OFF.TabIndex = 36
+        Me.cmdID3out4OFF.Text = "Out4OFF"
+        Me.cmdID3out4OFF.UseVisualStyleBackColor = True
         '
-        'Button7
+        'cmdID3out4ON
         '
-        Me.Button7.Location = New System.Drawing.Point(249, 45)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(75, 23)
-        Me.Button7.TabIndex = 35
-        Me.Button7.Text = "Out4ON"
-        Me.Button7.UseVisualStyleBackColor = True
+        Me.cmdID3out4ON.Location = New System.Drawing.Point(249, 45)
+        Me.cmdID3out4ON.Name = "cmdID3out4ON"
+        Me.cmdID3out4ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out4ON.TabIndex = 35
+        Me.cmdID3out4ON.Text = "Out4ON"
+        Me.cmdID3out4ON.UseVisualStyleBackColor = True
         '
-        'Button6
+        'cmdID3out3OFF
         '
-        Me.Button6.Location = New System.Drawing.Point(168, 74)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(75, 23)
-        Me.Button6.TabIndex = 34
-        Me.Button6.Text = "Out3OFF"
-        Me.Button6.UseVisualStyleBackColor = True
+        Me.cmdID3out3OFF.Location = New System.Drawing.Point(168, 74)
+        Me.cmdID3out3OFF.Name = "cmdID3out3OFF"
+        Me.cmdID3out3OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out3OFF.TabIndex = 34
+        Me.cmdID3out3OFF.Text = "Out3OFF"
+        Me.cmdID3out3OFF.UseVisualStyleBackColor = True
         '
-        'Button5
+        'cmdID3out3ON
         '
-        Me.Button5.Location = New System.Drawing.Point(168, 45)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(75, 23)
-        Me.Button5.TabIndex = 33
-        Me.Button5.Text = "Out3ON"
-        Me.Button5.UseVisualStyleBackColor = True
+        Me.cmdID3out3ON.Location = New System.Drawing.Point(168, 45)
+        Me.cmdID3out3ON.Name = "cmdID3out3ON"
+        Me.cmdID3out3ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out3ON.TabIndex = 33
+        Me.cmdID3out3ON.Text = "Out3ON"
+        Me.cmdID3out3ON.UseVisualStyleBackColor = True
         '
-        'Button4
+        'cmdID3out2OFF
         '
-        Me.Button4.Location = New System.Drawing.Point(87, 74)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(75, 23)
-        Me.Button4.TabIndex = 32
-        Me.Button4.Text = "Out2OFF"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.cmdID3out2OFF.Location = New System.Drawing.Point(87, 74)
+        Me.cmdID3out2OFF.Name = "cmdID3out2OFF"
+        Me.cmdID3out2OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out2OFF.TabIndex = 32
+        Me.cmdID3out2OFF.Text = "Out2OFF"
+        Me.cmdID3out2OFF.UseVisualStyleBackColor = True
         '
-        'Button3
+        'cmdID3out2ON
         '
-        Me.Button3.Location = New System.Drawing.Point(87, 45)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 23)
-        Me.Button3.TabIndex = 31
-        Me.Button3.Text = "Out2ON"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.cmdID3out2ON.Location = New System.Drawing.Point(87, 45)
+        Me.cmdID3out2ON.Name = "cmdID3out2ON"
+        Me.cmdID3out2ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out2ON.TabIndex = 31
+        Me.cmdID3out2ON.Text = "Out2ON"
+        Me.cmdID3out2ON.UseVisualStyleBackColor = True
         '
-        'Button2
+        'cmdID3out1OFF
         '
-        Me.Button2.Location = New System.Drawing.Point(6, 74)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 30
-        Me.Button2.Text = "Out1OFF"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.cmdID3out1OFF.Location = New System.Drawing.Point(6, 74)
+        Me.cmdID3out1OFF.Name = "cmdID3out1OFF"
+        Me.cmdID3out1OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out1OFF.TabIndex = 30
+        Me.cmdID3out1OFF.Text = "Out1OFF"
+        Me.cmdID3out1OFF.UseVisualStyleBackColor = True
         '
-        'Button1
+        'cmdID3out1ON
         '
-        Me.Button1.Location = New System.Drawing.Point(6, 45)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 29
-        Me.Button1.Text = "Out1ON"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdID3out1ON.Location = New System.Drawing.Point(6, 45)
+        Me.cmdID3out1ON.Name = "cmdID3out1ON"
+        Me.cmdID3out1ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID3out1ON.TabIndex = 29
+        Me.cmdID3out1ON.Text = "Out1ON"
+        Me.cmdID3out1ON.UseVisualStyleBackColor = True
         '
         'txtID3
         '
@@ -1021,14 +1021,14 @@ Partial Class PcApp1
         Me.GroupBox5.Controls.Add(Me.LabelID4v1)
         Me.GroupBox5.Controls.Add(Me.cmdID4v2)
         Me.GroupBox5.Controls.Add(Me.cmdID4v1)
-        Me.GroupBox5.Controls.Add(Me.Button18)
-        Me.GroupBox5.Controls.Add(Me.Button17)
-        Me.GroupBox5.Controls.Add(Me.Button16)
-        Me.GroupBox5.Controls.Add(Me.Button15)
-        Me.GroupBox5.Controls.Add(Me.Button14)
-        Me.GroupBox5.Controls.Add(Me.Button13)
-        Me.GroupBox5.Controls.Add(Me.Button12)
-        Me.GroupBox5.Controls.Add(Me.Button11)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out4OFF)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out4ON)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out3OFF)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out3ON)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out2OFF)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out2ON)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out1OFF)
+        Me.GroupBox5.Controls.Add(Me.cmdID4out1ON)
         Me.GroupBox5.Controls.Add(Me.txtID4)
         Me.GroupBox5.Location = New System.Drawing.Point(12, 425)
         Me.GroupBox5.Name = "GroupBox5"
@@ -1192,77 +1192,77 @@ Partial Class PcApp1
         Me.cmdID4v1.Text = "V01?"
         Me.cmdID4v1.UseVisualStyleBackColor = True
         '
-        'Button18
+        'cmdID4out4OFF
         '
-        Me.Button18.Location = New System.Drawing.Point(249, 74)
-        Me.Button18.Name = "Button18"
-        Me.Button18.Size = New System.Drawing.Size(75, 23)
-        Me.Button18.TabIndex = 46
-        Me.Button18.Text = "Out4OFF"
-        Me.Button18.UseVisualStyleBackColor = True
+        Me.cmdID4out4OFF.Location = New System.Drawing.Point(249, 74)
+        Me.cmdID4out4OFF.Name = "cmdID4out4OFF"
+        Me.cmdID4out4OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out4OFF.TabIndex = 46
+        Me.cmdID4out4OFF.Text = "Out4OFF"
+        Me.cmdID4out4OFF.UseVisualStyleBackColor = True
         '
-        'Button17
+        'cmdID4out4ON
         '
-        Me.Button17.Location = New System.Drawing.Point(249, 45)
-        Me.Button17.Name = "Button17"
-        Me.Button17.Size = New System.Drawing.Size(75, 23)
-        Me.Button17.TabIndex = 45
-        Me.Button17.Text = "Out4ON"
-        Me.Button17.UseVisualStyleBackColor = True
+        Me.cmdID4out4ON.Location = New System.Drawing.Point(249, 45)
+        Me.cmdID4out4ON.Name = "cmdID4out4ON"
+        Me.cmdID4out4ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out4ON.TabIndex = 45
+        Me.cmdID4out4ON.Text = "Out4ON"
+        Me.cmdID4out4ON.UseVisualStyleBackColor = True
         '
-        'Button16
+        'cmdID4out3OFF
         '
-        Me.Button16.Location = New System.Drawing.Point(168, 74)
-        Me.Button16.Name = "Button16"
-        Me.Button16.Size = New System.Drawing.Size(75, 23)
-        Me.Button16.TabIndex = 44
-        Me.Button16.Text = "Out3OFF"
-        Me.Button16.UseVisualStyleBackColor = True
+        Me.cmdID4out3OFF.Location = New System.Drawing.Point(168, 74)
+        Me.cmdID4out3OFF.Name = "cmdID4out3OFF"
+        Me.cmdID4out3OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out3OFF.TabIndex = 44
+        Me.cmdID4out3OFF.Text = "Out3OFF"
+        Me.cmdID4out3OFF.UseVisualStyleBackColor = True
         '
-        'Button15
+        'cmdID4out3ON
         '
-        Me.Button15.Location = New System.Drawing.Point(168, 45)
-        Me.Button15.Name = "Button15"
-        Me.Button15.Size = New System.Drawing.Size(75, 23)
-        Me.Button15.TabIndex = 43
-        Me.Button15.Text = "Out3ON"
-        Me.Button15.UseVisualStyleBackColor = True
+        Me.cmdID4out3ON.Location = New System.Drawing.Point(168, 45)
+        Me.cmdID4out3ON.Name = "cmdID4out3ON"
+        Me.cmdID4out3ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out3ON.TabIndex = 43
+        Me.cmdID4out3ON.Text = "Out3ON"
+        Me.cmdID4out3ON.UseVisualStyleBackColor = True
         '
-        'Button14
+        'cmdID4out2OFF
         '
-        Me.Button14.Location = New System.Drawing.Point(87, 74)
-        Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(75, 23)
-        Me.Button14.TabIndex = 42
-        Me.Button14.Text = "Out2OFF"
-        Me.Button14.UseVisualStyleBackColor = True
+        Me.cmdID4out2OFF.Location = New System.Drawing.Point(87, 74)
+        Me.cmdID4out2OFF.Name = "cmdID4out2OFF"
+        Me.cmdID4out2OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out2OFF.TabIndex = 42
+        Me.cmdID4out2OFF.Text = "Out2OFF"
+        Me.cmdID4out2OFF.UseVisualStyleBackColor = True
         '
-        'Button13
+        'cmdID4out2ON
         '
-        Me.Button13.Location = New System.Drawing.Point(87, 45)
-        Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(75, 23)
-        Me.Button13.TabIndex = 41
-        Me.Button13.Text = "Out2ON"
-        Me.Button13.UseVisualStyleBackColor = True
+        Me.cmdID4out2ON.Location = New System.Drawing.Point(87, 45)
+        Me.cmdID4out2ON.Name = "cmdID4out2ON"
+        Me.cmdID4out2ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out2ON.TabIndex = 41
+        Me.cmdID4out2ON.Text = "Out2ON"
+        Me.cmdID4out2ON.UseVisualStyleBackColor = True
         '
-        'Button12
+        'cmdID4out1OFF
         '
-        Me.Button12.Location = New System.Drawing.Point(6, 74)
-        Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(75, 23)
-        Me.Button12.TabIndex = 40
-        Me.Button12.Text = "Out1OFF"
-        Me.Button12.UseVisualStyleBackColor = True
+        Me.cmdID4out1OFF.Location = New System.Drawing.Point(6, 74)
+        Me.cmdID4out1OFF.Name = "cmdID4out1OFF"
+        Me.cmdID4out1OFF.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out1OFF.TabIndex = 40
+        Me.cmdID4out1OFF.Text = "Out1OFF"
+        Me.cmdID4out1OFF.UseVisualStyleBackColor = True
         '
-        'Button11
+        'cmdID4out1ON
         '
-        Me.Button11.Location = New System.Drawing.Point(6, 45)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(75, 23)
-        Me.Button11.TabIndex = 39
-        Me.Button11.Text = "Out1ON"
-        Me.Button11.UseVisualStyleBackColor = True
+        Me.cmdID4out1ON.Location = New System.Drawing.Point(6, 45)
+        Me.cmdID4out1ON.Name = "cmdID4out1ON"
+        Me.cmdID4out1ON.Size = New System.Drawing.Size(75, 23)
+        Me.cmdID4out1ON.TabIndex = 39
+        Me.cmdID4out1ON.Text = "Out1ON"
+        Me.cmdID4out1ON.UseVisualStyleBackColor = True
         '
         'txtID4
         '
@@ -1341,28 +1341,28 @@ Partial Class PcApp1
     Friend WithEvents cmdID2v1 As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents txtID3 As System.Windows.Forms.TextBox
-    Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out4OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out4ON As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out3OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out3ON As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out2OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out2ON As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out1OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID3out1ON As System.Windows.Forms.Button
     Friend WithEvents cmdID3v2 As System.Windows.Forms.Button
     Friend WithEvents cmdID3v1 As System.Windows.Forms.Button
     Friend WithEvents LabelID3v2 As System.Windows.Forms.Label
     Friend WithEvents LabelID3v1 As System.Windows.Forms.Label
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
     Friend WithEvents txtID4 As System.Windows.Forms.TextBox
-    Friend WithEvents Button18 As System.Windows.Forms.Button
-    Friend WithEvents Button17 As System.Windows.Forms.Button
-    Friend WithEvents Button16 As System.Windows.Forms.Button
-    Friend WithEvents Button15 As System.Windows.Forms.Button
-    Friend WithEvents Button14 As System.Windows.Forms.Button
-    Friend WithEvents Button13 As System.Windows.Forms.Button
-    Friend WithEvents Button12 As System.Windows.Forms.Button
-    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out4OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out4ON As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out3OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out3ON As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out2OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out2ON As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out1OFF As System.Windows.Forms.Button
+    Friend WithEvents cmdID4out1ON As System.Windows.Forms.Button
     Friend WithEvents cmdID4v2 As System.Windows.Forms.Button
     Friend WithEvents cmdID4v1 As System.Windows.Forms.Button
     Friend WithEvents LabelID4v2 As System.Windows.Forms.Label

@@ -221,68 +221,68 @@ L1:
                 cmdID2out4ON.Enabled = True
             End If
             If XMes = txtID3.Text & "O1H" Then
-                Button1.Enabled = False
-                Button2.Enabled = True
+                cmdID3out1ON.Enabled = False
+                cmdID3out1OFF.Enabled = True
             End If
             If XMes = txtID3.Text & "O1L" Then
-                Button2.Enabled = False
-                Button1.Enabled = True
+                cmdID3out1OFF.Enabled = False
+                cmdID3out1ON.Enabled = True
             End If
             If XMes = txtID3.Text & "O2H" Then
-                Button3.Enabled = False
-                Button4.Enabled = True
+                cmdID3out2ON.Enabled = False
+                cmdID3out2OFF.Enabled = True
             End If
             If XMes = txtID3.Text & "O2L" Then
-                Button4.Enabled = False
-                Button3.Enabled = True
+                cmdID3out2OFF.Enabled = False
+                cmdID3out2ON.Enabled = True
             End If
             If XMes = txtID3.Text & "O3H" Then
-                Button5.Enabled = False
-                Button6.Enabled = True
+                cmdID3out3ON.Enabled = False
+                cmdID3out3OFF.Enabled = True
             End If
             If XMes = txtID3.Text & "O3L" Then
-                Button6.Enabled = False
-                Button5.Enabled = True
+                cmdID3out3OFF.Enabled = False
+                cmdID3out3ON.Enabled = True
             End If
             If XMes = txtID3.Text & "O4H" Then
-                Button7.Enabled = False
-                Button8.Enabled = True
+                cmdID3out4ON.Enabled = False
+                cmdID3out4OFF.Enabled = True
             End If
             If XMes = txtID3.Text & "O4L" Then
-                Button8.Enabled = False
-                Button7.Enabled = True
+                cmdID3out4OFF.Enabled = False
+                cmdID3out4ON.Enabled = True
             End If
             If XMes = txtID4.Text & "O1H" Then
-                Button11.Enabled = False
-                Button12.Enabled = True
+                cmdID4out1ON.Enabled = False
+                cmdID4out1OFF.Enabled = True
             End If
             If XMes = txtID4.Text & "O1L" Then
-                Button12.Enabled = False
-                Button11.Enabled = True
+                cmdID4out1OFF.Enabled = False
+                cmdID4out1ON.Enabled = True
             End If
             If XMes = txtID4.Text & "O2H" Then
-                Button13.Enabled = False
-                Button14.Enabled = True
+                cmdID4out2ON.Enabled = False
+                cmdID4out2OFF.Enabled = True
             End If
             If XMes = txtID4.Text & "O2L" Then
-                Button14.Enabled = False
-                Button13.Enabled = True
+                cmdID4out2OFF.Enabled = False
+                cmdID4out2ON.Enabled = True
             End If
             If XMes = txtID4.Text & "O3H" Then
-                Button15.Enabled = False
-                Button16.Enabled = True
+                cmdID4out3ON.Enabled = False
+                cmdID4out3OFF.Enabled = True
             End If
             If XMes = txtID4.Text & "O3L" Then
-                Button16.Enabled = False
-                Button15.Enabled = True
+                cmdID4out3OFF.Enabled = False
+                cmdID4out3ON.Enabled = True
             End If
             If XMes = txtID4.Text & "O4H" Then
-                Button17.Enabled = False
-                Button18.Enabled = True
+                cmdID4out4ON.Enabled = False
+                cmdID4out4OFF.Enabled = True
             End If
             If XMes = txtID4.Text & "O4L" Then
-                Button18.Enabled = False
-                Button17.Enabled = True
+                cmdID4out4OFF.Enabled = False
+                cmdID4out4ON.Enabled = True
             End If
         Else
             ' Replies shorter than four characters match nothing, so only txtMsg shows them.
@@ -440,42 +440,42 @@ L0:
 
 #Region "ID3"
     ' Out 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdID3out1ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out1ON.Click
         UPort = txtID3.Text & "O1H"
         Port()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub cmdID3out2ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out2ON.Click
         UPort = txtID3.Text & "O2H"
         Port()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub cmdID3out3ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out3ON.Click
         UPort = txtID3.Text & "O3H"
         Port()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+    Private Sub cmdID3out4ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out4ON.Click
         UPort = txtID3.Text & "O4H"
         Port()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cmdID3out1OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out1OFF.Click
         UPort = txtID3.Text & "O1L"
         Port()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub cmdID3out2OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out2OFF.Click
         UPort = txtID3.Text & "O2L"
         Port()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub cmdID3out3OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out3OFF.Click
         UPort = txtID3.Text & "O3L"
         Port()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+    Private Sub cmdID3out4OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID3out4OFF.Click
         UPort = txtID3.Text & "O4L"
         Port()
     End Sub
@@ -493,42 +493,42 @@ L0:
 
 #Region "ID4"
     ' Out 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+    Private Sub cmdID4out1ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out1ON.Click
         UPort = txtID4.Text & "O1H"
         Port()
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+    Private Sub cmdID4out2ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out2ON.Click
         UPort = txtID4.Text & "O2H"
         Port()
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+    Private Sub cmdID4out3ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out3ON.Click
         UPort = txtID4.Text & "O3H"
         Port()
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+    Private Sub cmdID4out4ON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out4ON.Click
         UPort = txtID4.Text & "O4H"
         Port()
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+    Private Sub cmdID4out1OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out1OFF.Click
         UPort = txtID4.Text & "O1L"
         Port()
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+    Private Sub cmdID4out2OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out2OFF.Click
         UPort = txtID4.Text & "O2L"
         Port()
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+    Private Sub cmdID4out3OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out3OFF.Click
         UPort = txtID4.Text & "O3L"
         Port()
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+    Private Sub cmdID4out4OFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdID4out4OFF.Click
         UPort = txtID4.Text & "O4L"
         Port()
     End Sub

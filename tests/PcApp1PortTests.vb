@@ -19,13 +19,13 @@ Public Class PcApp1PortTests
 
     <Fact>
     Public Sub OutputButtonsFollowTheModuleEcho()
-        Click(f, "Button3")
+        Click(f, "cmdID3out2ON")
         Assert.Equal("2O2H", Find(f, "txtMsg").Text.Trim())
-        Assert.False(Find(f, "Button3").Enabled)
-        Assert.True(Find(f, "Button4").Enabled)
-        Click(f, "Button4")
-        Assert.False(Find(f, "Button4").Enabled)
-        Assert.True(Find(f, "Button3").Enabled)
+        Assert.False(Find(f, "cmdID3out2ON").Enabled)
+        Assert.True(Find(f, "cmdID3out2OFF").Enabled)
+        Click(f, "cmdID3out2OFF")
+        Assert.False(Find(f, "cmdID3out2OFF").Enabled)
+        Assert.True(Find(f, "cmdID3out2ON").Enabled)
     End Sub
 
     <Fact>
