@@ -26,7 +26,7 @@ Partial Class vb22USS1
         Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
         Me.txtMsg = New System.Windows.Forms.TextBox()
         Me.TimerTry = New System.Windows.Forms.Timer(Me.components)
-        Me.smdStart = New System.Windows.Forms.Button()
+        Me.cmdStart = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.txtHi = New System.Windows.Forms.TextBox()
         Me.txtLo = New System.Windows.Forms.TextBox()
@@ -56,15 +56,15 @@ Partial Class vb22USS1
         '
         Me.TimerTry.Interval = 10000
         '
-        'smdStart
+        'cmdStart
         '
-        Me.smdStart.CausesValidation = False
-        Me.smdStart.Location = New System.Drawing.Point(341, 12)
-        Me.smdStart.Name = "smdStart"
-        Me.smdStart.Size = New System.Drawing.Size(75, 23)
-        Me.smdStart.TabIndex = 1
-        Me.smdStart.Text = "Start"
-        Me.smdStart.UseVisualStyleBackColor = True
+        Me.cmdStart.CausesValidation = False
+        Me.cmdStart.Location = New System.Drawing.Point(341, 12)
+        Me.cmdStart.Name = "cmdStart"
+        Me.cmdStart.Size = New System.Drawing.Size(75, 23)
+        Me.cmdStart.TabIndex = 1
+        Me.cmdStart.Text = "Start"
+        Me.cmdStart.UseVisualStyleBackColor = True
         '
         'GroupBox2
         '
@@ -182,7 +182,7 @@ Partial Class vb22USS1
         Me.Controls.Add(Me.cmdStop)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.GroupBox2)
-        Me.Controls.Add(Me.smdStart)
+        Me.Controls.Add(Me.cmdStart)
         Me.Controls.Add(Me.txtMsg)
         Me.Name = "vb22USS1"
         Me.Text = "Form1"
@@ -197,7 +197,7 @@ Partial Class vb22USS1
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents txtMsg As System.Windows.Forms.TextBox
     Friend WithEvents TimerTry As System.Windows.Forms.Timer
-    Friend WithEvents smdStart As System.Windows.Forms.Button
+    Friend WithEvents cmdStart As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents txtHi As System.Windows.Forms.TextBox
     Friend WithEvents txtLo As System.Windows.Forms.TextBox

@@ -152,7 +152,7 @@ L0:
         End If
     End Sub
 
-    Private Sub smdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles smdStart.Click
+    Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
         Call PortOpen()
     End Sub
 

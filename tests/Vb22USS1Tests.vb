@@ -31,7 +31,7 @@ Public Class Vb22USS1Tests
                 End If
             End Sub
         watch.Start()
-        Click(f, "smdStart")
+        Click(f, "cmdStart")
         Return seen
     End Function
 
@@ -118,7 +118,7 @@ Public Class Vb22USS1Tests
         StartLine("sensor", "70")
         f.Show()
         Find(f, "txtBaud").Text = "fast"
-        Click(f, "smdStart")
+        Click(f, "cmdStart")
         Assert.Equal("COM-BAUD-ID settings or Timeout Error!", Find(f, "txtMsg").Text)
     End Sub
 End Class
