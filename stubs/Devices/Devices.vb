@@ -10,13 +10,12 @@ Module Devices
     End Sub
 
     ''' <summary>
-    ''' Reads commands ended by CR. For a served ID, "O&lt;n&gt;H" / "O&lt;n&gt;L" sets output n
-    ''' and is echoed; "V0&lt;n&gt;" is answered with "=" and value n. Other IDs get no answer.
+    ''' Reads commands ended by CR. For a served ID, "O&lt;n&gt;H" / "O&lt;n&gt;L" (output n on / off)
+    ''' is echoed; "V0&lt;n&gt;" is answered with "=" and value n. Other IDs get no answer.
     ''' </summary>
     Sub Relay(ByVal args() As String)
         Dim ids As New List(Of String)
         Dim values As New Dictionary(Of String, String)
-        Dim outputs As New Dictionary(Of String, Char)
         For i = 1 To args.Length - 1
             Dim eq = args(i).IndexOf("="c)
             If eq < 0 Then ids.Add(args(i)) Else values(args(i).Substring(0, eq)) = args(i).Substring(eq + 1)
@@ -30,7 +29,6 @@ Module Devices
                 Dim m = Regex.Match(command.ToString(), "^(.+?)(O(\d)([HL])|V0\d)$")
                 If m.Success AndAlso ids.Contains(m.Groups(1).Value) Then
                     If m.Groups(3).Success Then
-                        outputs(m.Groups(1).Value & m.Groups(3).Value) = m.Groups(4).Value
                         Send(m.Value)
                     ElseIf values.ContainsKey(m.Value) Then
                         Send(m.Value & "=" & values(m.Value))
