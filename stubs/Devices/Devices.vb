@@ -26,7 +26,7 @@ Module Devices
             If c <> 13 Then
                 command.Append(ChrW(c))
             ElseIf command.Length > 0 Then
-                Dim m = Regex.Match(command.ToString(), "^(.+?)(O(\d)([HL])|V0\d)$")
+                Dim m = Regex.Match(command.ToString(), "^(.+?)(O(\d)[HL]|V0\d)$")
                 If m.Success AndAlso ids.Contains(m.Groups(1).Value) Then
                     If m.Groups(3).Success Then
                         Send(m.Value)
